@@ -124,7 +124,7 @@ Partial Class FldName
         Me.Label1.Location = New System.Drawing.Point(3, 50)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(132, 37)
-        Me.Label1.Text = "PrePlant NUE, %"
+        Me.Label1.Text = "TopDress NUE, %"
         '
         'Label2
         '
@@ -132,7 +132,7 @@ Partial Class FldName
         Me.Label2.Location = New System.Drawing.Point(120, 50)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(133, 28)
-        Me.Label2.Text = "TopDress NUE, %"
+        Me.Label2.Text = "PrePlant NUE, %"
         '
         'txtNUE
         '

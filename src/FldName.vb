@@ -221,6 +221,10 @@ Public Class FldName
         ConfigLoad = True
     End Sub
 
+    Private Sub mnuHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        How_To_Run.Show()
+    End Sub
+
     Private Sub ResetLabels()
         Lavg.Text = "0"
         LR1.Text = "0"
