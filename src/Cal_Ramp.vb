@@ -278,14 +278,14 @@ Public Class Cal_Ramp
         End If
 
         For xrow = 1 To 25 'Calculate sum of first 25 digital counts; next line takes the average
-            startRate = startRate + Data(xrow, 4)
+            startRate = startRate + Data(StartLine + xrow - 1, 4)
         Next
 
         'Compute the average digital count for the first 25 sensing rows
         ndvi_ave = startRate / 25
 
         For xrow = 1 To 25 'Compute standard dev. for first 25 ndvi counts
-            ndvi_temp = ndvi_temp + (Data(xrow, 4) - ndvi_ave) ^ 2
+            ndvi_temp = ndvi_temp + (Data(StartLine + xrow - 1, 4) - ndvi_ave) ^ 2
         Next
 
         ' Sample standard deviation, divisor n − 1 = 24 for 25 rows.
@@ -295,8 +295,9 @@ Public Class Cal_Ramp
         'Find the starting location of the step transitions by computing the digital counts shift
         Do
             ' Stops at the first row at or below the mean plus one standard deviation, and that
-            ' offset moves StartLine forward. If row 1 already qualifies, StartLine is unchanged.
-            If Data(xrow, 4) - ndvi_ave - ndvi_sd <= 0 Then Exit Do
+            ' offset moves StartLine forward. If the ramp's first row already qualifies, StartLine
+            ' is unchanged.
+            If Data(StartLine + xrow - 1, 4) - ndvi_ave - ndvi_sd <= 0 Then Exit Do
             xrow = xrow + 1
         Loop
 
@@ -627,8 +628,8 @@ Public Class Cal_Ramp
 
         Next yparam
 
-        'Average value from total number of input ramps should be stored in the last row of table (NumRamps + 1)
-        CalcData(NumRamps + 1, 1) = "Average"
+        'Average value from the accepted ramps is stored in the last row of table (RampNumber + 1)
+        CalcData(RampNumber + 1, 1) = "Average"
 
         'Display values in the labels
         L31.Text = Math.Round(CDbl(CalcData(RampNumber + 1, 2)), 3) 'ndvi_0
