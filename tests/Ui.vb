@@ -11,7 +11,8 @@ Module Ui
 
     ''' <summary>
     ''' Runs a test on a new STA thread, which gets its own default form instances, with the shared
-    ''' state reset to that of a fresh start. Forms left open are disposed afterwards.
+    ''' state reset to that of a fresh start. Forms left open and the files written are removed
+    ''' afterwards.
     ''' </summary>
     Sub OnUiThread(body As Action)
         Dim failure As Exception = Nothing
@@ -34,6 +35,7 @@ Module Ui
                     For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray()
                         form.Dispose()
                     Next
+                    If IO.Directory.Exists(Scratch) Then IO.Directory.Delete(Scratch, True)
                 End Try
             End Sub)
         thread.SetApartmentState(Threading.ApartmentState.STA)
@@ -93,9 +95,11 @@ Module Ui
         Return path
     End Function
 
+    Private ReadOnly Scratch As String = IO.Path.Combine(IO.Path.GetTempPath(), "RampMobileAnalysis.Tests")
+
     ''' <summary>A path in a fresh temporary folder, for a file that the program writes.</summary>
     Function NewPath(name As String) As String
-        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim folder = IO.Path.Combine(Scratch, Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         Return IO.Path.Combine(folder, name)
     End Function
