@@ -47,7 +47,7 @@ Partial Class MainForm
         '
         'mnuCalRamp
         '
-        Me.mnuCalRamp.Text = "Ramp & SBNRC"
+        Me.mnuCalRamp.Text = "Ramp && SBNRC"
         '
         'mnuFldName
         '
