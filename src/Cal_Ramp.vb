@@ -30,43 +30,48 @@ Public Class Cal_Ramp
         Reset_Lables()
 
         file = New IO.StreamReader(FileName)
-        DataFlag = True
+        ' Set again once every row is read, so a file that fails part way is not analysed.
+        DataFlag = False
         Cursor.Current = Cursors.WaitCursor
 
-        ' The first line is a header and is discarded; data rows are numbered from 1.
-        Sample = file.ReadLine
-        Do
+        Try
+            ' The first line is a header and is discarded; data rows are numbered from 1.
             Sample = file.ReadLine
-            ' In VB an empty string equals Nothing, so a blank line ends reading and any later
-            ' rows are ignored.
-            If Sample = Nothing Then
-                file.Close()
-                Exit Do
-            End If
-
-            ' Column 2 marks ramps, column 4 holds the NDVI counts, and column 6 is later
-            ' overwritten with the assigned rate.
-            CharLine = Len(Sample)
-            LineCount = LineCount + 1
-            DataLineCount = LineCount
-            counter = 0 : IndexCount = 0
-
             Do
-                Dim tempData As String = ""
-                counter = counter + 1
-                Do
-                    IndexCount = IndexCount + 1
-                    If IndexCount > CharLine Then Exit Do
-                    If Mid(Sample, IndexCount, 1) = "," Then Exit Do
-                    tempData = tempData & Mid(Sample, IndexCount, 1)
-                Loop
-                ' The last field, with no trailing comma, is stored once the scan passes the line
-                ' end. An empty field makes CDbl throw.
-                Data(LineCount, counter) = CDbl(tempData)
+                Sample = file.ReadLine
+                ' In VB an empty string equals Nothing, so a blank line ends reading and any later
+                ' rows are ignored.
+                If Sample = Nothing Then
+                    file.Close()
+                    Exit Do
+                End If
 
-                If IndexCount > CharLine Then Exit Do
+                ' Column 2 marks ramps, column 4 holds the NDVI counts, and column 6 is later
+                ' overwritten with the assigned rate.
+                CharLine = Len(Sample)
+                LineCount = LineCount + 1
+                DataLineCount = LineCount
+                counter = 0 : IndexCount = 0
+
+                Do
+                    Dim tempData As String = ""
+                    counter = counter + 1
+                    Do
+                        IndexCount = IndexCount + 1
+                        If IndexCount > CharLine Then Exit Do
+                        If Mid(Sample, IndexCount, 1) = "," Then Exit Do
+                        tempData = tempData & Mid(Sample, IndexCount, 1)
+                    Loop
+                    ' The last field, with no trailing comma, is stored once the scan passes the line
+                    ' end. An empty field makes CDbl throw.
+                    Data(LineCount, counter) = CDbl(tempData)
+
+                    If IndexCount > CharLine Then Exit Do
+                Loop
             Loop
-        Loop
+        Finally
+            file.Close()
+        End Try
 
         Cursor.Current = Cursors.Default
         DataFlag = True
@@ -126,13 +131,16 @@ Public Class Cal_Ramp
 
         If FileName = Nothing Then Exit Sub
         file = New IO.StreamReader(FileName)
-        ' Format: step count on the first line, then one rate per line, with the low-rate end
-        ' first.
-        NumStep = CType(file.ReadLine(), Integer)
-        For xrow = 1 To NumStep
-            StepRates(xrow) = CType(file.ReadLine(), Double)
-        Next
-        file.Close()
+        Try
+            ' Format: step count on the first line, then one rate per line, with the low-rate end
+            ' first.
+            NumStep = CType(file.ReadLine(), Integer)
+            For xrow = 1 To NumStep
+                StepRates(xrow) = CType(file.ReadLine(), Double)
+            Next
+        Finally
+            file.Close()
+        End Try
         ConfigLoaded = True
     End Sub
     Public Sub Master()
@@ -363,10 +371,10 @@ Public Class Cal_Ramp
 
                 slope = TempSlope / refIndexRate
                 ndvi_intercept = IndexRate_ave - IndexNDVI_ave * slope
-                ' The first accepted window is compared with the starting minimum of 100. The
-                ' second replaces the minimum with its own slope but does not take its intercept.
-                ' If no window is accepted, Sillintercept keeps whatever value it already held.
-                If count_slope = 1 Then slope_height = slope 'sets initial minimum slope
+                ' The first accepted window sets the minimum slope and its intercept; later windows
+                ' replace them only when flatter. If no window is accepted, Sillintercept keeps
+                ' whatever value it already held.
+                If count_slope = 0 Then slope_height = slope : Sillintercept = ndvi_intercept 'sets initial minimum slope
                 count_slope = count_slope + 1
 
                 If Math.Abs(slope) < Math.Abs(slope_height) Then 'check to see if size of slope if smaller than current min; if true, assign slope to max_index, assign intercept to min_intercept

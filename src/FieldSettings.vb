@@ -103,8 +103,8 @@ Public Class FieldSettings
                     Loop
                     'If B=1 and B=2 this is just the name of the algorithms, not the coefficients
                     If B = 1 Or B = 2 Then Master.AlgorithmID(A, B) = S1
-                    'Coeffecients are read into AlgorParam
-                    If B > 2 Then Master.AlgorParam(A, B - 2) = CDbl(S1)
+                    'Coeffecients are read into AlgorParam; an empty field, as after a trailing comma, is skipped
+                    If B > 2 And S1 <> "" Then Master.AlgorParam(A, B - 2) = Val(S1)
                     If C > D Then Exit Do
                 Loop
             Loop

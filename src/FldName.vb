@@ -5,9 +5,10 @@ Imports System.Math
 Public Class FldName
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' Rows 1 to 4 hold the ramp number and the rounded rate, one row for each label pair.
+    ''' One row from 1 for each analysed ramp, with the ramp number and the rounded rate; rows 1 to
+    ''' 4 also show in the label pairs.
     ''' </summary>
-    Public OutData(4, 6) As String
+    Public OutData(10000, 6) As String
     Public ConfigLoad As Boolean = False
     Public DataLoad As Boolean = False
 
@@ -209,15 +210,17 @@ Public Class FldName
 
         Dim objReader As New System.IO.StreamReader(FileName)
 
-        'Read Config Inputs
-        NumStep = objReader.ReadLine
-        ' The first line gives the step count, and each following line holds one rate. A count of
-        ' 0 reads none.
-        For i = 1 To NumStep
-            StepRates(i) = objReader.ReadLine
-        Next
-
-        objReader.Close()
+        Try
+            'Read Config Inputs
+            NumStep = objReader.ReadLine
+            ' The first line gives the step count, and each following line holds one rate. A count
+            ' of 0 reads none.
+            For i = 1 To NumStep
+                StepRates(i) = objReader.ReadLine
+            Next
+        Finally
+            objReader.Close()
+        End Try
         ConfigLoad = True
     End Sub
 

@@ -90,6 +90,12 @@ Public Class CalRampTests
                 Assert.Equal({0.4, 0.0, 0.7, 120.0}, {Master.Data(41, 4), Master.Data(41, 6), Master.Data(80, 4), Master.Data(80, 6)})
                 ' 80 / RI 1.4 is above 50; 80 / 1.75 is not.
                 Assert.Equal({"Ramp 1 " & HighRate}, warnings)
+
+                ' The flattest tail window, row 30 at 0.7 beside the last step, gives NDVI N even when
+                ' the next window, with the dip of row 29, is steeper.
+                Click(screen.mnuOpenData, SensorFile(Ramp(140, 10, 0.5, 0.6).Concat(Ramp(120, 8, 0.7)).Concat(Ramp(112, 1, 0.3, 0.7)).Concat(Ramp(110, 10, 0.7)).ToArray()))
+                Click(screen.mnuAnalyze)
+                Assert.Equal("0.7", screen.L12.Text)
             End Sub)
     End Sub
 

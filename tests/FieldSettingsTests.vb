@@ -33,7 +33,7 @@ Public Class FieldSettingsTests
             Sub()
                 Click(Start().mnuNRich)
                 Click(Screens.NRich_Strip.mnuFieldSettings, WriteFile("algorithms.csv", "Name,Type,A,B,N,RIA,RIB,MaxRI,TestWt",
-                                                                      "Wheat,C,590,258.2,0.0239,1,0,2,60", "Sorghum,D,4000,0,0.015,1,0,2,56"))
+                                                                      "Wheat,C,590,258.2,0.0239,1,0,2,60,", "Sorghum,D,4000,0,0.015,1,0,2,56"))
                 Dim settings = Screens.FieldSettings
                 settings.txtMaxYld.Text = "80"
                 settings.txtCumGDD.Text = "60"
