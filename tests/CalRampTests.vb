@@ -91,11 +91,14 @@ Public Class CalRampTests
                 ' 80 / RI 1.4 is above 50; 80 / 1.75 is not.
                 Assert.Equal({"Ramp 1 " & HighRate}, warnings)
 
-                ' The flattest tail window, row 30 at 0.7 beside the last step, gives NDVI N even when
-                ' the next window, with the dip of row 29, is steeper.
-                Click(screen.mnuOpenData, SensorFile(Ramp(140, 10, 0.5, 0.6).Concat(Ramp(120, 8, 0.7)).Concat(Ramp(112, 1, 0.3, 0.7)).Concat(Ramp(110, 10, 0.7)).ToArray()))
+                ' Ramp 1: the flattest tail window, row 30 at 0.7 beside the last step, gives NDVI N
+                ' even when the next window, with the dip of row 29, is steeper. Ramp 2: its own two
+                ' high first rows, not ramp 1's rows, move its steps to start at row 43.
+                Click(screen.mnuOpenData, SensorFile(Ramp(140, 10, 0.5, 0.6).Concat(Ramp(120, 8, 0.7)).Concat(Ramp(112, 1, 0.3, 0.7)).Concat(Ramp(110, 10, 0.7)).ToArray(),
+                                                     Ramp(240, 2, 0.9).Concat(Ramp(238, 10, 0.5, 0.6, 0.7, 0.7)).ToArray()))
                 Click(screen.mnuAnalyze)
                 Assert.Equal("0.7", screen.L12.Text)
+                Assert.Equal({0.0, 40.0}, {Master.Data(52, 6), Master.Data(53, 6)})
             End Sub)
     End Sub
 
