@@ -330,36 +330,35 @@ Public Class Cal_Ramp
         Dim xrow, i As Integer
         Dim TempSlope, ndvi_intercept As Double
         Dim slope, slope_height As Double
-        Dim IndexRate_ave, IndexNDVI_ave, refIndexRate, refIndexNDVI, refDeltaRate, refDeltaNDVI As Double
+        Dim IndexNDVI_ave, IndexRate_ave, refIndexRate, refDeltaRate, refDeltaNDVI As Double
         Dim count_slope As Integer
 
         refDeltaRate = 0 : refDeltaNDVI = 0 : slope_height = 100
-        IndexRate_ave = 0 : IndexNDVI_ave = 0 : slope = 100
+        IndexNDVI_ave = 0 : IndexRate_ave = 0 : slope = 100
         i = 0 : count_slope = 0 : TempSlope = 0
-        Dim TotalIndexRate As Double
         Dim TotalIndexNDVI As Double
+        Dim TotalIndexRate As Double
 
 
         ' Each pass fits column 4 against the rates in column 6 over the tail window from xrow to
         ' EndLine. The flattest slope's intercept becomes Sillintercept. Deviations are taken from
         ' the running mean of the rows added so far, not from the window's final mean.
         For xrow = EndLine To StartLine Step -1
-            TotalIndexRate = 0 : TotalIndexNDVI = 0
+            TotalIndexNDVI = 0 : TotalIndexRate = 0
 
             For xcol = EndLine To xrow Step -1
-                TotalIndexRate = TotalIndexRate + Data(xcol, 4)
-                TotalIndexNDVI = TotalIndexNDVI + Data(xcol, 6)
+                TotalIndexNDVI = TotalIndexNDVI + Data(xcol, 4)
+                TotalIndexRate = TotalIndexRate + Data(xcol, 6)
 
                 i = EndLine + 1 - xcol
 
-                IndexRate_ave = TotalIndexRate / i
                 IndexNDVI_ave = TotalIndexNDVI / i
+                IndexRate_ave = TotalIndexRate / i
 
-                refDeltaRate = Data(xcol, 6) - IndexNDVI_ave
-                refDeltaNDVI = Data(xcol, 4) - IndexRate_ave
+                refDeltaRate = Data(xcol, 6) - IndexRate_ave
+                refDeltaNDVI = Data(xcol, 4) - IndexNDVI_ave
 
-                refIndexRate = refIndexRate + (Data(xcol, 6) - IndexNDVI_ave) ^ 2
-                refIndexNDVI = refIndexNDVI + (Data(xcol, 4) - IndexRate_ave) ^ 2
+                refIndexRate = refIndexRate + (Data(xcol, 6) - IndexRate_ave) ^ 2
 
                 TempSlope = TempSlope + refDeltaRate * refDeltaNDVI
             Next xcol
@@ -370,7 +369,7 @@ Public Class Cal_Ramp
             If refDeltaRate <> 0 Then 'avoid "Divide by Zero" error.
 
                 slope = TempSlope / refIndexRate
-                ndvi_intercept = IndexRate_ave - IndexNDVI_ave * slope
+                ndvi_intercept = IndexNDVI_ave - IndexRate_ave * slope
                 ' The first accepted window sets the minimum slope and its intercept; later windows
                 ' replace them only when flatter. If no window is accepted, Sillintercept keeps
                 ' whatever value it already held.
@@ -386,8 +385,7 @@ Public Class Cal_Ramp
             refDeltaRate = 0
             refDeltaNDVI = 0
             refIndexRate = 0
-            refIndexNDVI = 0
-            TempSlope = 0 : IndexRate_ave = 0 : IndexNDVI_ave = 0
+            TempSlope = 0 : IndexNDVI_ave = 0 : IndexRate_ave = 0
         Next
     End Sub
     ''' <summary>
@@ -395,57 +393,55 @@ Public Class Cal_Ramp
     ''' slope and its intercept are kept as TransSlope and TransIntercept.
     ''' </summary>
     Public Sub FitTransCurve()
-        Dim xcol, slope_temp, z As Double
+        Dim slope_temp As Double
 
         Dim i, j As Integer
         Dim ndvi_intercept As Double
         Dim TotalSlope As Double
-        Dim IndexRate_ave, IndexNDVI_ave, refIndexRate, refIndexNDVI, refDeltaRate, refDeltaNDVI As Double
+        Dim IndexNDVI_ave, IndexRate_ave, refIndexRate, refDeltaRate, refDeltaNDVI As Double
         Dim count As Integer
         Dim count_slope As Integer
         Dim xrange As Integer
-        Dim refDelta_x, refDelta_y, Temp_slope As Double
+        Dim refDelta_y, refDelta_x, Temp_slope As Double
 
-        z = 0 : xcol = 0 : IndexRate_ave = 0 : IndexNDVI_ave = 0
+        IndexNDVI_ave = 0 : IndexRate_ave = 0
         i = 0 : j = 0 : count = 0 : ndvi_intercept = 0
         slope_temp = 0 : TotalSlope = 0 : count_slope = 0
-        refDelta_x = 0 : refDelta_y = 0 : xrange = 0
+        refDelta_y = 0 : refDelta_x = 0 : xrange = 0
 
         xrange = 2 * Increment
 
-        ' The window sums are rebuilt on every pass. refIndexRate, refIndexNDVI and Temp_slope are
-        ' not reset between passes, so each slope uses deviations accumulated over all earlier
-        ' rows with a rate above zero.
+        ' The window sums are rebuilt on every pass. refIndexRate and Temp_slope are not reset
+        ' between passes, so each slope uses deviations accumulated over all earlier rows with a
+        ' rate above zero.
         For i = StartLine To EndLine
 
-            refDelta_x = 0 : refDelta_y = 0
+            refDelta_y = 0 : refDelta_x = 0
             refDeltaRate = 0 : refDeltaNDVI = 0
-            IndexRate_ave = 0 : IndexNDVI_ave = 0 : count = count + 1
+            IndexNDVI_ave = 0 : IndexRate_ave = 0 : count = count + 1
             ndvi_intercept = 0 : count_slope = 0
 
             For j = StartLine To i
-                refDelta_x = refDelta_x + Data(j, 4)
-                refDelta_y = refDelta_y + Data(j, 6)
+                refDelta_y = refDelta_y + Data(j, 4)
+                refDelta_x = refDelta_x + Data(j, 6)
             Next j
 
             If Data(i, 6) > 0 Then
-                IndexRate_ave = refDelta_x / (i - (StartLine - 1))
                 IndexNDVI_ave = refDelta_y / (i - (StartLine - 1))
+                IndexRate_ave = refDelta_x / (i - (StartLine - 1))
 
-                refDeltaRate = Data(i, 6) - IndexNDVI_ave
-                refDeltaNDVI = Data(i, 4) - IndexRate_ave
+                refDeltaRate = Data(i, 6) - IndexRate_ave
+                refDeltaNDVI = Data(i, 4) - IndexNDVI_ave
 
                 refIndexRate = refIndexRate + refDeltaRate * refDeltaRate
-                refIndexNDVI = refIndexNDVI + refDeltaNDVI * refDeltaNDVI
                 Temp_slope = Temp_slope + refDeltaRate * refDeltaNDVI
 
-                z = Temp_slope / (refIndexRate * refIndexNDVI) ^ 0.5
                 ' A zero refIndexRate means every deviation so far was zero, so this is 0 / 0.
                 ' That gives NaN in Double arithmetic rather than an exception, and NaN fails the
                 ' greater-than test below.
                 slope_temp = Temp_slope / refIndexRate
 
-                ndvi_intercept = IndexRate_ave - IndexNDVI_ave * slope_temp
+                ndvi_intercept = IndexNDVI_ave - IndexRate_ave * slope_temp
 
                 If count_slope = 1 Then
                     'sets initial minimum slope
@@ -467,7 +463,7 @@ Public Class Cal_Ramp
             End If
         Next i
 
-        refDelta_x = 0 : refDelta_y = 0
+        refDelta_y = 0 : refDelta_x = 0
     End Sub
     Private Sub ComputeStatistics()
         Dim tempRI, tempYPFP, tempYPN, tempFarmerYPmax, tempGrowerGrossInc As Double
