@@ -4,7 +4,7 @@ Public Class Cal_Ramp
     Public Increment As Integer
     Public ConfigLoaded As Boolean
 
-    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Cal_Ramp_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
     End Sub
     Private Sub mnuOpenSensorData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOpenData.Click
@@ -27,7 +27,7 @@ Public Class Cal_Ramp
         If FileName = Nothing Then Exit Sub
         FieldFile = FileName
         File_Name.Text = FieldFile
-        Reset_Lables()
+        Reset_Labels()
 
         file = New IO.StreamReader(FileName)
         ' Set again once every row is read, so a file that fails part way is not analysed.
@@ -677,7 +677,7 @@ Public Class Cal_Ramp
         End If
     End Sub
 
-    Private Sub Reset_Lables()
+    Private Sub Reset_Labels()
         L11.Text = "0"
         L12.Text = "0"
         L13.Text = "0"

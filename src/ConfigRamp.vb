@@ -55,7 +55,7 @@ Public Class ConfigRamp
         Me.Hide()
     End Sub
 
-    Private Sub txtNumStep_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNumStep.TextChanged
+    Private Sub txtNumStep_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNumStep.TextChanged
         NumStep = Val(txtNumStep.Text)
     End Sub
 

@@ -126,7 +126,7 @@ Public Class FldName
         Lavg.Text = Round(AVGR, 0)
     End Sub
 
-    Private Sub mnuReturn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReturn.Click
+    Private Sub mnuReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReturn.Click
         Me.Hide()
     End Sub
 

@@ -95,7 +95,7 @@ Public Class NRich_Strip
 
    End Sub
 
-   Private Sub mnuReturn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReturn.Click
+   Private Sub mnuReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReturn.Click
       ' Hide keeps the form and its entered values for the next Show.
       Hide()
    End Sub
