@@ -23,7 +23,7 @@ Public Class ConfigRamp
         ' Step numbers index StepRates directly, so the zero-rate step is entry 1; re-entering a
         ' step overwrites its rate while the list gains another line.
         StepRates(RampStep) = RampRate
-        Me.ListBox1.Items.Add(CStr(CSng(RampStep)) & "   " & CStr(CSng(RampRate)))
+        Me.ListBox1.Items.Add(CStr(RampStep) & "   " & CStr(RampRate))
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
